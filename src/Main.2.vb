@@ -43,6 +43,14 @@ Partial Public Class Main
         End
     End Sub
 
+    Private Sub ChangeSkinsFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeSkinsFolderToolStripMenuItem.Click
+        ' Kept in Location.sp as the first-run prompt keeps it; on Cancel nothing changes.
+        If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            SteamSkinsDir = FolderBrowserDialog1.SelectedPath
+            My.Computer.FileSystem.WriteAllText(AppDir & "\bin\Location.sp", SteamSkinsDir, False)
+        End If
+    End Sub
+
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         ' Show is modeless, so the main form stays usable while the about box is open.
         AboutBox1.Show()
@@ -277,6 +285,30 @@ Partial Public Class Main
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Only the swatch panel changes here; no preview control follows this colour.
             OfP.BackColor = ColorDialog1.Color
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each font label takes the chosen font and shows its name. The export writes these fonts.
+    ''' </summary>
+    Private Sub MFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MFC.Click
+        If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            MFontT.Font = FontDialog1.Font
+            MFontT.Text = FontDialog1.Font.Name
+        End If
+    End Sub
+
+    Private Sub SFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SFC.Click
+        If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            SFT.Font = FontDialog1.Font
+            SFT.Text = FontDialog1.Font.Name
+        End If
+    End Sub
+
+    Private Sub LFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LFC.Click
+        If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            LFT.Font = FontDialog1.Font
+            LFT.Text = FontDialog1.Font.Name
         End If
     End Sub
 
