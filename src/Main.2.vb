@@ -289,25 +289,26 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Each font label takes the chosen font and shows its name. The export writes these fonts.
+    ''' Each font label takes its own copy of the chosen font, which the dialog's next choice may
+    ''' dispose, and shows its name. The export writes these fonts.
     ''' </summary>
     Private Sub MFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MFC.Click
         If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            MFontT.Font = FontDialog1.Font
+            MFontT.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
             MFontT.Text = FontDialog1.Font.Name
         End If
     End Sub
 
     Private Sub SFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SFC.Click
         If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            SFT.Font = FontDialog1.Font
+            SFT.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
             SFT.Text = FontDialog1.Font.Name
         End If
     End Sub
 
     Private Sub LFC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LFC.Click
         If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            LFT.Font = FontDialog1.Font
+            LFT.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
             LFT.Text = FontDialog1.Font.Name
         End If
     End Sub

@@ -61,6 +61,17 @@ Friend Class Dialogs
                End Sub
     End Function
 
+    ''' <summary>Selects each item in the dialog's list that holds it, as a user's click does, then presses the button.</summary>
+    Public Shared Function Pick(ByVal caption As String, ParamArray items As String()) As Action(Of Form)
+        Return Sub(d)
+                   For Each item In items
+                       Dim list = Find(Of ListBox)(d, Function(l) l.FindStringExact(item) >= 0)
+                       list.SelectedIndex = list.FindStringExact(item)
+                   Next
+                   Press(caption)(d)
+               End Sub
+    End Function
+
     ''' <summary>Keeps the message box's text in seen, then presses OK.</summary>
     Public Shared Function Read(ByVal seen As List(Of String)) As Action(Of Form)
         Return Sub(d)

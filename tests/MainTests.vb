@@ -168,17 +168,23 @@ Public Class MainTests
         Dim f = Start()
         Dim large = f.LFT.Font
         f.TabControl1.SelectedTab = f.FontTab
-        Using d As New Dialogs(Press("OK"), Press("Cancel"), Type("Mine", "OK"), Press("OK"))
-            f.FontDialog1.Font = New Font("DejaVu Serif", 14)
+        ' Each later pick in the dialog's list must leave the fonts already chosen whole.
+        Using d As New Dialogs(Pick("OK", "DejaVu Serif", "14"), Pick("OK", "DejaVu Sans Mono", "10"), Pick("OK", "DejaVu Sans"),
+                               Pick("Cancel", "DejaVu Serif"), Type("Mine", "OK"), Press("OK"))
             f.MFC.PerformClick()
-            f.FontDialog1.Font = New Font("DejaVu Sans Mono", 10)
+            f.SFC.PerformClick()
+            f.SFC.PerformClick()
             f.LFC.PerformClick()
             f.ExportToSteamToolStripMenuItem.PerformClick()
             Assert.Equal(0, d.Left)
         End Using
+        For Each label In {f.MFontT, f.SFT, f.LFT}
+            TextRenderer.MeasureText(label.Text, label.Font)
+        Next
         Assert.Equal("DejaVu Serif", f.MFontT.Text)
         Dim res = Exported(Skins)
         Assert.Contains("Name DejaVu Serif" & vbNewLine & "tall 14" & vbNewLine, res)
+        Assert.Contains("Name DejaVu Sans" & vbNewLine & "tall 10" & vbNewLine, res)
         Assert.Contains("Name " & large.Name & vbNewLine & "tall " & large.Size & vbNewLine, res)
     End Sub
 
