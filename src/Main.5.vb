@@ -10,7 +10,7 @@ Partial Public Class Main
         ' folders take the same name, so the name given at the prompt decides both paths.
         Dim resFile As Object
         Dim Handle As Integer = FreeFile() 'Gets free file handle (for writing content to the .res file
-        ' Export is shown before the prompt and closed after End If, so it opens and closes even
+        ' Export is shown before the prompt and disposed after End If, so it opens and closes even
         ' when no name is given.
         Export.Show() 'Shows the export form
         Dim SkinName As String = InputBox("Name of your Skin?") 'Asks for the name
@@ -287,6 +287,7 @@ Partial Public Class Main
         ' Runs on both branches. This is the tenth step of a successful export and the only step
         ' after an empty name.
         Export.ExProg.PerformStep()
-        Export.Close()
+        ' Dispose, as Close does to a shown modeless form (Mono's disabled form ignores Close).
+        Export.Dispose()
     End Sub
 End Class

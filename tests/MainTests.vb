@@ -135,6 +135,7 @@ Public Class MainTests
         Assert.Equal(res.Count(Function(c) c = "{"c), res.Count(Function(c) c = "}"c))
         Assert.False(File.Exists(Path.Combine(Skins, "Mine", "old.txt")))
         Assert.False(Directory.Exists(Path.Combine(AppDir, "Mine")))
+        Assert.Empty(Application.OpenForms.OfType(Of WindowsApplication1.Export)())
     End Sub
 
     <Fact>
@@ -147,6 +148,7 @@ Public Class MainTests
         Assert.Equal({"Please Enter a Name!", "Steam Paint failed to create Skin!"}, seen)
         Assert.Empty(Directory.GetDirectories(Skins))
         Assert.Equal(2, Directory.GetDirectories(AppDir).Length)
+        Assert.Empty(Application.OpenForms.OfType(Of WindowsApplication1.Export)())
     End Sub
 
     <Fact>
