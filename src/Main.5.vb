@@ -15,8 +15,10 @@ Partial Public Class Main
         Export.Show() 'Shows the export form
         Dim SkinName As String = InputBox("Name of your Skin?") 'Asks for the name
         ' InputBox returns an empty string for a blank entry and also for Cancel, so cancelling
-        ' ends here too, without copying or writing anything.
-        If SkinName = "" Then
+        ' ends here too, without copying or writing anything. A name that is not one plain folder
+        ' name ("." or "..", a path separator, a character that file names do not allow) ends here
+        ' too, so both folders stay inside AppDir and SteamSkinsDir.
+        If SkinName.Trim(". ".ToCharArray()) = "" OrElse SkinName.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 OrElse SkinName <> Path.GetFileName(SkinName) Then
             MsgBox("Please Enter a Name!", MsgBoxStyle.Exclamation)
             MsgBox("Steam Paint failed to create Skin!", MsgBoxStyle.Critical, "Error!")
         Else
@@ -32,7 +34,7 @@ Partial Public Class Main
             ' Every colour gets a fixed 255 after the Color_RGB text.
             WriteLine(Handle, "ClayBG" & Chr(34) & Color_RGB(BGP.BackColor.ToArgb()) & " 255") 'Sets Clay as BGP
             ' A successful export performs ten progress steps: nine in this branch and one after
-            ' End If. An empty name performs only that last one.
+            ' End If. A refused name performs only that last one.
             Export.ExProg.PerformStep() 'Steps Progressbar
             WriteLine(Handle, "LightClayBG" & Chr(34) & Color_RGB(FP.BackColor.ToArgb()) & " 255") 'Lightclay
             WriteLine(Handle, "TitleBG" & Chr(34) & Color_RGB(ATP.BackColor.ToArgb()) & " 255")
@@ -285,7 +287,7 @@ Partial Public Class Main
             MsgBox("The Skin has been" & Chr(13) & "created succesfully!", MsgBoxStyle.Exclamation)
         End If
         ' Runs on both branches. This is the tenth step of a successful export and the only step
-        ' after an empty name.
+        ' after a refused name.
         Export.ExProg.PerformStep()
         ' Dispose, as Close does to a shown modeless form (Mono's disabled form ignores Close).
         Export.Dispose()

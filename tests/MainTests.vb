@@ -138,11 +138,13 @@ Public Class MainTests
         Assert.Empty(Application.OpenForms.OfType(Of WindowsApplication1.Export)())
     End Sub
 
-    <Fact>
-    Public Sub ExportWithAnEmptyNameIsRefusedAndCreatesNothing()
+    <Theory>
+    <InlineData("")>
+    <InlineData("Blue/Grey")>
+    Public Sub ExportWithAnEmptyOrNotPlainFolderNameIsRefusedAndCreatesNothing(ByVal name As String)
         Dim f = Start()
         Dim seen As New List(Of String)
-        Using d As New Dialogs(Type("", "OK"), Read(seen), Read(seen))
+        Using d As New Dialogs(Type(name, "OK"), Read(seen), Read(seen))
             f.ExportToSteamToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal({"Please Enter a Name!", "Steam Paint failed to create Skin!"}, seen)
