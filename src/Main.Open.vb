@@ -5,17 +5,15 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        Dim ff As Integer = FreeFile()
         OpenFileDialog1.Filter = "Steam Paint File (*.sp)|*.sp"
         OpenFileDialog1.Title = "Open Color Scheme"
         ' Cancelling the dialog leaves every preview colour as it was.
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' This holds the whole text of the file, not its path.
-            Dim filename As String = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
+            Dim contents As String = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
             ' Lines must end in CR LF. A file with bare LF line ends stays one element, so data(0)
             ' holds every line and CInt fails. A trailing line break only adds an unused empty
             ' element.
-            Dim data As Object = Split(filename, vbCrLf)
+            Dim data As Object = Split(contents, vbCrLf)
             BGP.BackColor = Color.FromArgb(CInt(data(0)))
             BG1.BackColor = Color.FromArgb(CInt(data(0))) 'background color
             BG2.BackColor = Color.FromArgb(CInt(data(0))) 'background color

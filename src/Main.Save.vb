@@ -5,9 +5,8 @@ Partial Public Class Main
         Dim FNum As Integer = FreeFile()
         SaveFileDialog1.Filter = "Steam Paint File (*.sp)|*.sp"
         SaveFileDialog1.Title = "Save Color Scheme"
-        Dim In_Boxng As DialogResult = SaveFileDialog1.ShowDialog
         ' On cancel no file is opened or written.
-        If In_Boxng = DialogResult.OK Then
+        If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             FileOpen(FNum, SaveFileDialog1.FileName, OpenMode.Output)
             ' One signed ARGB integer per line in this fixed order. A reader maps each line to an
             ' area by its position, so reordering or inserting lines changes the file format.
