@@ -29,42 +29,42 @@ Partial Public Class Main
             ' The template must therefore already contain the opening of the colour block these
             ' lines belong to.
             FileOpen(Handle, AppDir & "\" & SkinName & "\resource\steamscheme.res", OpenMode.Append) 'Opens res for writing
-            ' WriteLine wraps the whole string in double quotes. The embedded Chr(34) closes the
+            ' WriteLine wraps the whole string in double quotes. The embedded quote closes the
             ' quote around the key name, and the quote WriteLine adds at the end closes the value.
             ' Every colour gets a fixed 255 after the Color_RGB text.
-            WriteLine(Handle, "ClayBG" & Chr(34) & Color_RGB(BGP.BackColor.ToArgb()) & " 255") 'Sets Clay as BGP
+            WriteLine(Handle, "ClayBG" & ControlChars.Quote & Color_RGB(BGP.BackColor.ToArgb()) & " 255") 'Sets Clay as BGP
             ' A successful export performs ten progress steps: nine in this branch and one after
             ' End If. A refused name performs only that last one.
             Export.ExProg.PerformStep() 'Steps Progressbar
-            WriteLine(Handle, "LightClayBG" & Chr(34) & Color_RGB(FP.BackColor.ToArgb()) & " 255") 'Lightclay
-            WriteLine(Handle, "TitleBG" & Chr(34) & Color_RGB(ATP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "LightClayBG" & ControlChars.Quote & Color_RGB(FP.BackColor.ToArgb()) & " 255") 'Lightclay
+            WriteLine(Handle, "TitleBG" & ControlChars.Quote & Color_RGB(ATP.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "TitleDimBG" & Chr(34) & Color_RGB(ITP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "DarkClayBG" & Chr(34) & Color_RGB(RCP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "TitleDimBG" & ControlChars.Quote & Color_RGB(ITP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "DarkClayBG" & ControlChars.Quote & Color_RGB(RCP.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "HighlightBG" & Chr(34) & Color_RGB(SRCP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "ClayEnabled" & Chr(34) & Color_RGB(M1P.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "HighlightBG" & ControlChars.Quote & Color_RGB(SRCP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "ClayEnabled" & ControlChars.Quote & Color_RGB(M1P.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "LightClayButton" & Chr(34) & Color_RGB(M2P.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "GameBG" & Chr(34) & Color_RGB(GP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "Bright" & Chr(34) & Color_RGB(MOP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "LightClayButton" & ControlChars.Quote & Color_RGB(M2P.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "GameBG" & ControlChars.Quote & Color_RGB(GP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "Bright" & ControlChars.Quote & Color_RGB(MOP.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "LightGray" & Chr(34) & Color_RGB(MTP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "OffWhite" & Chr(34) & Color_RGB(I1P.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "DullGreen" & Chr(34) & Color_RGB(I2P.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "LightGray" & ControlChars.Quote & Color_RGB(MTP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "OffWhite" & ControlChars.Quote & Color_RGB(I1P.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "DullGreen" & ControlChars.Quote & Color_RGB(I2P.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "ClayDisabledText" & Chr(34) & Color_RGB(I3P.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "DisabledText1" & Chr(34) & Color_RGB(I4P.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "Highlight" & Chr(34) & Color_RGB(HP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "ClayDisabledText" & ControlChars.Quote & Color_RGB(I3P.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "DisabledText1" & ControlChars.Quote & Color_RGB(I4P.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "Highlight" & ControlChars.Quote & Color_RGB(HP.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "SelText" & Chr(34) & Color_RGB(HTP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "TitleText" & Chr(34) & Color_RGB(ATTP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "TitleDimText" & Chr(34) & Color_RGB(ITTP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "SelText" & ControlChars.Quote & Color_RGB(HTP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "TitleText" & ControlChars.Quote & Color_RGB(ATTP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "TitleDimText" & ControlChars.Quote & Color_RGB(ITTP.BackColor.ToArgb()) & " 255")
             Export.ExProg.PerformStep()
-            WriteLine(Handle, "FText" & Chr(34) & Color_RGB(FMP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "Ingame" & Chr(34) & Color_RGB(IGP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "Online" & Chr(34) & Color_RGB(OP.BackColor.ToArgb()) & " 255")
-            WriteLine(Handle, "Offline" & Chr(34) & Color_RGB(OfP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "FText" & ControlChars.Quote & Color_RGB(FMP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "Ingame" & ControlChars.Quote & Color_RGB(IGP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "Online" & ControlChars.Quote & Color_RGB(OP.BackColor.ToArgb()) & " 255")
+            WriteLine(Handle, "Offline" & ControlChars.Quote & Color_RGB(OfP.BackColor.ToArgb()) & " 255")
             ' Closes every file opened with FileOpen. This must happen before WriteAllText reopens
             ' the same path, so the buffered colour lines are flushed first and sit above the
             ' closing brace and the font block.
@@ -284,7 +284,7 @@ Partial Public Class Main
                 My.Computer.FileSystem.MoveDirectory(AppDir & "\" & SkinName, SteamSkinsDir & "\" & SkinName)
 
             End If
-            MsgBox("The Skin has been" & Chr(13) & "created succesfully!", MsgBoxStyle.Exclamation)
+            MsgBox("The Skin has been" & vbCr & "created succesfully!", MsgBoxStyle.Exclamation)
         End If
         ' Runs on both branches. This is the tenth step of a successful export and the only step
         ' after a refused name.
