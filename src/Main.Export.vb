@@ -8,7 +8,7 @@ Partial Public Class Main
         ' Builds the skin in a folder named after the skin under AppDir, appends the colour and
         ' font definitions to its steamscheme.res, then moves that folder into SteamSkinsDir. Both
         ' folders take the same name, so the name given at the prompt decides both paths.
-        Dim resFile As Object
+        Dim resFile As String
         Dim Handle As Integer = FreeFile() 'Gets free file handle (for writing content to the .res file
         ' Export is shown before the prompt and disposed after End If, so it opens and closes even
         ' when no name is given.
@@ -28,7 +28,7 @@ Partial Public Class Main
             ' Append mode keeps the copied template's contents and adds these lines after them.
             ' The template must therefore already contain the opening of the colour block these
             ' lines belong to.
-            FileOpen(Handle, AppDir & "\" & SkinName & "\resource\steamscheme.res", OpenMode.Append) 'Opens res for writing
+            FileOpen(Handle, resFile, OpenMode.Append) 'Opens res for writing
             ' WriteLine wraps the whole string in double quotes. The embedded quote closes the
             ' quote around the key name, and the quote WriteLine adds at the end closes the value.
             ' Every colour gets a fixed 255 after the Color_RGB text.
