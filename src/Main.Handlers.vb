@@ -1,7 +1,3 @@
-Imports System.security
-Imports System.Security.AccessControl
-Imports System.IO
-
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 

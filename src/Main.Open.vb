@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Media
-
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports Microsoft.Win32
-Imports System.Drawing.Text
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
