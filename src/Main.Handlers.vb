@@ -1,9 +1,6 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-#End Region
-
     ''' <summary>
     ''' Runs once when the form opens and sets SteamSkinsDir before any other handler can use it.
     ''' Location.sp in AppDir\bin records the chosen skins folder between runs.
